@@ -34,7 +34,7 @@ Public Class Form1
         Me.Button1.Focus()
     End Sub
 
-    Private Sub Excel2007RefEdit1_OnSelectionChange(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Excel2007RefEdit1.Changed
+    Private Sub Excel2007RefEdit1_Changed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Excel2007RefEdit1.Changed
         'when the RefEdit.Address property 
         'changes capture to a textbox.
         TextBox1.Text = Excel2007RefEdit1.Address
